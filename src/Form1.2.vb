@@ -108,13 +108,12 @@ Partial Public Class Form1
         If ComboBox1.SelectedIndex = 4 Then TextBox2.Text = "19.01.1753"
 
         Dim Firstday As String = TextBox1.Text
-        ' CDate here, and the implicit String-to-Date conversions below, read the text with the
-        ' current culture. The dd.MM.yyyy strings only come out as day.month.year where that
-        ' culture orders dates the same way. Text that does not parse throws and stops the
-        ' handler, before any button, label or crew box is updated.
-        Dim Firstdayvar As Date = CDate(Firstday)
+        ' ParseExact here and below reads the dd.MM.yyyy texts day first, whatever order the
+        ' current culture gives dates. Text that does not parse throws and stops the handler,
+        ' before any button, label or crew box is updated.
+        Dim Firstdayvar As Date = Date.ParseExact(Firstday, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim Secondday As String = TextBox2.Text
-        Dim Secondayvar As Date = Secondday
+        Dim Secondayvar As Date = Date.ParseExact(Secondday, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         ' DateDiff counts whole days from the reference to the picked date. Example: 20.02.1753
         ' against 12.01.1753 gives 39 days, and 39 Mod 35 = 4, so RadioButton5 and Label71 are
         ' marked.
@@ -129,9 +128,9 @@ Partial Public Class Form1
 
         TextBox12.Text = "12.01.1753"
         Dim Firstday3 As String = TextBox1.Text
-        Dim Firstday3var As Date = Firstday3
+        Dim Firstday3var As Date = Date.ParseExact(Firstday3, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim Secondday3 As String = TextBox12.Text
-        Dim Secondday3var As Date = Secondday3
+        Dim Secondday3var As Date = Date.ParseExact(Secondday3, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         TextBox13.Text = DateDiff(DateInterval.Day, Secondday3var, Firstday3var)
         ' This count always uses the index-0 reference, whatever ComboBox1 holds. So the crew
         ' texts selected by Calc33 do not change with the crew choice, while the buttons and

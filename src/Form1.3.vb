@@ -6,15 +6,15 @@ Partial Public Class Form1
     ''' from the current picker date whenever the team selection changes.
     ''' </summary>
     Public Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' This copies the picker's displayed text, not its Value. CDate below parses it back with
-        ' the current culture, so the picker's format must be one that culture can read.
+        ' This copies the picker's displayed text. The day count below takes the picked date from
+        ' Value instead, as that text is still in the picker's long format on the first call.
         TextBox1.Text = DateTimePicker1.Text
 
         ' Only indices 0 to 4 assign a reference date. Any other index leaves TextBox2 with its
         ' previous text, so the last team's reference date stays in use.
         If ComboBox1.SelectedIndex = 0 Then
-            ' The reference dates are written day-first as dd.MM.yyyy and parsed by CDate with the
-            ' current culture. In sorted order they are 05.01, 12.01, 19.01, 26.01 and 02.02, each
+            ' The reference dates are written day-first as dd.MM.yyyy and parsed that way in any
+            ' culture. In sorted order they are 05.01, 12.01, 19.01, 26.01 and 02.02, each
             ' 7 days apart. Five teams at 7 days each cover the 35-day cycle. Because of this, one
             ' team's position equals another team's position shifted by a multiple of 7, mod 35.
             TextBox2.Text = "12.01.1753"
@@ -35,10 +35,10 @@ Partial Public Class Form1
         Dim Date1 As String = TextBox1.Text
         Dim Date2 As String = TextBox2.Text
 
-        ' c is the picked date and d is the team's reference date. A text that CDate cannot read
-        ' throws here, and then nothing below is updated.
-        Dim c As Date = CDate(Date1)
-        Dim d As Date = CDate(Date2)
+        ' c is the picked date at midnight and d is the team's reference date. A reference text
+        ' that ParseExact cannot read throws here, and then nothing below is updated.
+        Dim c As Date = DateTimePicker1.Value.Date
+        Dim d As Date = Date.ParseExact(Date2, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         ' DateDiff(Day, d, c) counts days from d to c. It is positive when the picked date is
         ' after the reference date. For example, 21.02.1753 against 12.01.1753 gives 40.
         Dim e1 As String = CStr(DateDiff(DateInterval.Day, d, c))

@@ -31,11 +31,11 @@ Partial Public Class Form1
         Dim gjeldende_dato, fire_skift_dato As Date
         Dim dagnr As Integer
         Dim rest As Double
-        ' The text goes back into Date values through the current culture's date order, which has
-        ' to read the dd.MM.yyyy strings day first. Parsing from text leaves both dates at
-        ' midnight, so the day count below is a whole number of calendar days.
-        gjeldende_dato = TextBox1.Text
-        fire_skift_dato = TextBox12.Text
+        ' The dd.MM.yyyy texts go back into Date values day first, whatever order the current
+        ' culture gives dates. Parsing from text leaves both dates at midnight, so the day count
+        ' below is a whole number of calendar days.
+        gjeldende_dato = Date.ParseExact(TextBox1.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+        fire_skift_dato = Date.ParseExact(TextBox12.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         ' This shows the total number of days since the reference date in TextBox12.
         TextBox13.Text = DateDiff(DateInterval.Day, fire_skift_dato, gjeldende_dato)
         ' DateDiff returns a Long, and Mod 35 keeps its sign. For any date on or after the

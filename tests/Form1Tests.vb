@@ -4,8 +4,14 @@
 ''' </summary>
 Public Class Form1Tests
 
-    Private Shared Function Shown() As Form1
+    ''' <summary>Shows a new Form1, in the named culture where one is given until the form is disposed.</summary>
+    Private Shared Function Shown(Optional ByVal culture As String = Nothing) As Form1
         Dim form As New Form1()
+        If culture IsNot Nothing Then
+            Dim old = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+            AddHandler form.Disposed, Sub() Threading.Thread.CurrentThread.CurrentCulture = old
+        End If
         form.Show()
         Return form
     End Function
@@ -34,9 +40,10 @@ Public Class Form1Tests
                                 Select Find(Of TextBox)(form, name).Text)
     End Function
 
-    <Fact>
-    Public Sub Start_ShowsTodayForSkiftA()
-        Using form = Shown()
+    ' en-US orders dates month first, yet the dd.MM.yyyy texts are still read day first.
+    <Theory, InlineData("nb-NO"), InlineData("en-US")>
+    Public Sub Start_ShowsTodayForSkiftA(ByVal culture As String)
+        Using form = Shown(culture)
             Dim day As Integer = DateDiff(DateInterval.Day, #1/12/1753#, Date.Today) Mod 35
             Assert.Equal(Date.Today.ToString("dd.MM.yyyy"), Find(Of TextBox)(form, "TextBox6").Text)
             Assert.Equal("Skift A", Find(Of ComboBox)(form, "ComboBox1").Text)
@@ -50,9 +57,9 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub PickDate_MarksCycleDayAndFillsCrewBoxes()
-        Using form = Shown()
+    <Theory, InlineData("nb-NO"), InlineData("en-US")>
+    Public Sub PickDate_MarksCycleDayAndFillsCrewBoxes(ByVal culture As String)
+        Using form = Shown(culture)
             Pick(form, #2/20/1753#)
             Assert.Equal("20.02.1753", Find(Of TextBox)(form, "TextBox6").Text)
             Assert.Equal("RadioButton5 Label71", Marks(form))
@@ -61,9 +68,9 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ChooseCrew_MovesMarkSevenDaysOn()
-        Using form = Shown()
+    <Theory, InlineData("nb-NO"), InlineData("en-US")>
+    Public Sub ChooseCrew_MovesMarkSevenDaysOn(ByVal culture As String)
+        Using form = Shown(culture)
             Pick(form, #2/20/1753#)
             Dim duties = Crew(form)
             Find(Of ComboBox)(form, "ComboBox1").SelectedIndex = 1
