@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The 35 radio buttons and Label67 to Label101 each stand for one day of the 35-day cycle. The
