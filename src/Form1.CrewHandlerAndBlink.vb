@@ -31,29 +31,23 @@ Partial Public Class Form1
             TextBox2.Text = "19.01.1753"
         End If
 
-        Dim Date1 As String = TextBox1.Text
-        Dim Date2 As String = TextBox2.Text
-
         ' c is the picked date at midnight and d is the team's reference date. A reference text
         ' that ParseExact cannot read throws here, and then nothing below is updated.
         Dim c As Date = DateTimePicker1.Value.Date
-        Dim d As Date = Date.ParseExact(Date2, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim d As Date = Date.ParseExact(TextBox2.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         ' DateDiff(Day, d, c) counts days from d to c. It is positive when the picked date is
         ' after the reference date. For example, 21.02.1753 against 12.01.1753 gives 40.
-        Dim e1 As String = CStr(DateDiff(DateInterval.Day, d, c))
-
         ' TextBox3 shows the raw day count. TextBox4 below shows the position within the 35-day
         ' cycle.
-        TextBox3.Text = e1.ToString
+        TextBox3.Text = CStr(DateDiff(DateInterval.Day, d, c))
 
         ' Worked number: 40 Mod 35 = 5, so team index 0 on 21.02.1753 is at Row 5. Team index 1,
         ' whose reference is 7 days earlier, gets 47 Mod 35 = 12. VB's Mod keeps the sign of the
         ' dividend. A picked date before the team's reference date therefore gives a Row from -34
         ' to -1. In that case no button is checked and no marker is shown.
-        Dim dbl As Double = DateDiff(DateInterval.Day, d, c) Mod 35
         ' DateDiff returns a Long and the remainder lies between -34 and 34, so CInt cannot
         ' overflow here.
-        Dim Row As Integer = CInt(dbl)
+        Dim Row As Integer = CInt(DateDiff(DateInterval.Day, d, c) Mod 35)
 
         TextBox4.Text = CStr(Row)
 

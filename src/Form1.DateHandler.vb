@@ -106,37 +106,29 @@ Partial Public Class Form1
         If ComboBox1.SelectedIndex = 3 Then TextBox2.Text = "26.01.1753"
         If ComboBox1.SelectedIndex = 4 Then TextBox2.Text = "19.01.1753"
 
-        Dim Firstday As String = TextBox1.Text
         ' ParseExact here and below reads the dd.MM.yyyy texts day first, whatever order the
         ' current culture gives dates. Text that does not parse throws and stops the handler,
         ' before any button, label or crew box is updated.
-        Dim Firstdayvar As Date = Date.ParseExact(Firstday, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
-        Dim Secondday As String = TextBox2.Text
-        Dim Secondayvar As Date = Date.ParseExact(Secondday, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim Firstdayvar As Date = Date.ParseExact(TextBox1.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim Secondayvar As Date = Date.ParseExact(TextBox2.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
         ' DateDiff counts whole days from the reference to the picked date. Example: 20.02.1753
         ' against 12.01.1753 gives 39 days, and 39 Mod 35 = 4, so RadioButton5 and Label71 are
         ' marked.
         TextBox3.Text = DateDiff(DateInterval.Day, Secondayvar, Firstdayvar)
         ' Mod keeps the sign of the day count, so a date before the chosen reference gives a value
         ' from -34 to 0. A negative value matches no button or label below, so all of them end up
-        ' cleared. Mod of a whole day count is whole, so the step through Double to Integer loses
-        ' nothing.
-        Dim Calc2 As Double = DateDiff(DateInterval.Day, Secondayvar, Firstdayvar) Mod 35
-        Dim Calc3 As Integer = Calc2
+        ' cleared.
+        Dim Calc3 As Integer = DateDiff(DateInterval.Day, Secondayvar, Firstdayvar) Mod 35
         TextBox4.Text = Calc3
 
         TextBox12.Text = "12.01.1753"
-        Dim Firstday3 As String = TextBox1.Text
-        Dim Firstday3var As Date = Date.ParseExact(Firstday3, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
-        Dim Secondday3 As String = TextBox12.Text
-        Dim Secondday3var As Date = Date.ParseExact(Secondday3, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
-        TextBox13.Text = DateDiff(DateInterval.Day, Secondday3var, Firstday3var)
+        Dim Secondday3var As Date = Date.ParseExact(TextBox12.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+        TextBox13.Text = DateDiff(DateInterval.Day, Secondday3var, Firstdayvar)
         ' This count always uses the index-0 reference, whatever ComboBox1 holds. So the crew
         ' texts selected by Calc33 do not change with the crew choice, while the buttons and
         ' labels do. For dates before 12.01.1753 Calc33 is negative, no branch below matches, and
         ' the five crew boxes keep their previous text.
-        Dim Calc22 As Double = DateDiff(DateInterval.Day, Secondday3var, Firstday3var) Mod 35
-        Dim Calc33 As Integer = Calc22
+        Dim Calc33 As Integer = DateDiff(DateInterval.Day, Secondday3var, Firstdayvar) Mod 35
         TextBox11.Text = Calc33
         '---------Uke day slutt--------
 

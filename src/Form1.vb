@@ -29,7 +29,6 @@ Partial Public Class Form1
         TextBox12.Text = "12.01.1753"
         Dim gjeldende_dato, fire_skift_dato As Date
         Dim dagnr As Integer
-        Dim rest As Double
         ' The dd.MM.yyyy texts go back into Date values day first, whatever order the current
         ' culture gives dates. Parsing from text leaves both dates at midnight, so the day count
         ' below is a whole number of calendar days.
@@ -40,9 +39,7 @@ Partial Public Class Form1
         ' DateDiff returns a Long, and Mod 35 keeps its sign. For any date on or after the
         ' reference the result is 0 to 34. For example, 16.02.1753 is 35 days after 12.01.1753,
         ' which gives 0, and the next day gives 1.
-        rest = DateDiff(DateInterval.Day, fire_skift_dato, gjeldende_dato) Mod 35
-        ' The remainder is at most 34, so converting it from Double to Integer loses nothing.
-        dagnr = rest
+        dagnr = DateDiff(DateInterval.Day, fire_skift_dato, gjeldende_dato) Mod 35
         TextBox11.Text = dagnr
         ' Each branch gives the five team boxes (TextBox5, 7, 8, 9 and 10) one morning team, one
         ' afternoon team, one team on the coming night, one team off and one on extended leave. A
