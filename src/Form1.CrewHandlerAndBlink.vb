@@ -31,378 +31,379 @@ Partial Public Class Form1
             TextBox2.Text = "19.01.1753"
         End If
 
-        ' c is the picked date at midnight and d is the team's reference date. A reference text
-        ' that ParseExact cannot read throws here, and then nothing below is updated.
-        Dim c As Date = DateTimePicker1.Value.Date
-        Dim d As Date = Date.ParseExact(TextBox2.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
-        ' DateDiff(Day, d, c) counts days from d to c. It is positive when the picked date is
-        ' after the reference date. For example, 21.02.1753 against 12.01.1753 gives 40.
+        ' PickedDate is the picked date at midnight and ReferenceDate is the team's reference
+        ' date. A reference text that ParseExact cannot read throws here, and then nothing below is
+        ' updated.
+        Dim PickedDate As Date = DateTimePicker1.Value.Date
+        Dim ReferenceDate As Date = Date.ParseExact(TextBox2.Text, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+        ' DateDiff counts days from ReferenceDate to PickedDate. It is positive when the picked
+        ' date is after the reference date. For example, 21.02.1753 against 12.01.1753 gives 40.
         ' TextBox3 shows the raw day count. TextBox4 below shows the position within the 35-day
         ' cycle.
-        TextBox3.Text = CStr(DateDiff(DateInterval.Day, d, c))
+        TextBox3.Text = CStr(DateDiff(DateInterval.Day, ReferenceDate, PickedDate))
 
-        ' Worked number: 40 Mod 35 = 5, so team index 0 on 21.02.1753 is at Row 5. Team index 1,
-        ' whose reference is 7 days earlier, gets 47 Mod 35 = 12. VB's Mod keeps the sign of the
-        ' dividend. A picked date before the team's reference date therefore gives a Row from -34
-        ' to -1. In that case no button is checked and no marker is shown.
+        ' Worked number: 40 Mod 35 = 5, so team index 0 on 21.02.1753 is at cycle day 5. Team
+        ' index 1, whose reference is 7 days earlier, gets 47 Mod 35 = 12. VB's Mod keeps the sign
+        ' of the dividend. A picked date before the team's reference date therefore gives a cycle
+        ' day from -34 to -1. In that case no button is checked and no marker is shown.
         ' DateDiff returns a Long and the remainder lies between -34 and 34, so CInt cannot
         ' overflow here.
-        Dim Row As Integer = CInt(DateDiff(DateInterval.Day, d, c) Mod 35)
+        Dim CycleDay As Integer = CInt(DateDiff(DateInterval.Day, ReferenceDate, PickedDate) Mod 35)
 
-        TextBox4.Text = CStr(Row)
+        TextBox4.Text = CStr(CycleDay)
 
-        ' Every button is assigned True or False on its own. A Row outside 0 to 34 therefore
+        ' Every button is assigned True or False on its own. A CycleDay outside 0 to 34 therefore
         ' leaves all 35 unchecked instead of keeping an earlier selection.
-        If Row = 0 Then
+        If CycleDay = 0 Then
             RadioButton1.Checked = True
         Else
             RadioButton1.Checked = False
         End If
-        If Row = 1 Then
+        If CycleDay = 1 Then
             RadioButton2.Checked = True
         Else
             RadioButton2.Checked = False
         End If
-        If Row = 2 Then
+        If CycleDay = 2 Then
             RadioButton3.Checked = True
         Else
             RadioButton3.Checked = False
         End If
-        If Row = 3 Then
+        If CycleDay = 3 Then
             RadioButton4.Checked = True
         Else
             RadioButton4.Checked = False
         End If
-        If Row = 4 Then
+        If CycleDay = 4 Then
             RadioButton5.Checked = True
         Else
             RadioButton5.Checked = False
         End If
-        If Row = 5 Then
+        If CycleDay = 5 Then
             RadioButton6.Checked = True
         Else
             RadioButton6.Checked = False
         End If
-        If Row = 6 Then
+        If CycleDay = 6 Then
             RadioButton7.Checked = True
         Else
             RadioButton7.Checked = False
         End If
-        If Row = 7 Then
+        If CycleDay = 7 Then
             RadioButton8.Checked = True
         Else
             RadioButton8.Checked = False
         End If
-        If Row = 8 Then
+        If CycleDay = 8 Then
             RadioButton9.Checked = True
         Else
             RadioButton9.Checked = False
         End If
-        If Row = 9 Then
+        If CycleDay = 9 Then
             RadioButton10.Checked = True
         Else
             RadioButton10.Checked = False
         End If
-        If Row = 10 Then
+        If CycleDay = 10 Then
             RadioButton11.Checked = True
         Else
             RadioButton11.Checked = False
         End If
-        If Row = 11 Then
+        If CycleDay = 11 Then
             RadioButton12.Checked = True
         Else
             RadioButton12.Checked = False
         End If
-        If Row = 12 Then
+        If CycleDay = 12 Then
             RadioButton13.Checked = True
         Else
             RadioButton13.Checked = False
         End If
-        If Row = 13 Then
+        If CycleDay = 13 Then
             RadioButton14.Checked = True
         Else
             RadioButton14.Checked = False
         End If
-        If Row = 14 Then
+        If CycleDay = 14 Then
             RadioButton15.Checked = True
         Else
             RadioButton15.Checked = False
         End If
-        If Row = 15 Then
+        If CycleDay = 15 Then
             RadioButton16.Checked = True
         Else
             RadioButton16.Checked = False
         End If
-        If Row = 16 Then
+        If CycleDay = 16 Then
             RadioButton17.Checked = True
         Else
             RadioButton17.Checked = False
         End If
-        If Row = 17 Then
+        If CycleDay = 17 Then
             RadioButton18.Checked = True
         Else
             RadioButton18.Checked = False
         End If
-        If Row = 18 Then
+        If CycleDay = 18 Then
             RadioButton19.Checked = True
         Else
             RadioButton19.Checked = False
         End If
-        If Row = 19 Then
+        If CycleDay = 19 Then
             RadioButton20.Checked = True
         Else
             RadioButton20.Checked = False
         End If
-        If Row = 20 Then
+        If CycleDay = 20 Then
             RadioButton21.Checked = True
         Else
             RadioButton21.Checked = False
         End If
-        If Row = 21 Then
+        If CycleDay = 21 Then
             RadioButton22.Checked = True
         Else
             RadioButton22.Checked = False
         End If
-        If Row = 22 Then
+        If CycleDay = 22 Then
             RadioButton23.Checked = True
         Else
             RadioButton23.Checked = False
         End If
-        If Row = 23 Then
+        If CycleDay = 23 Then
             RadioButton24.Checked = True
         Else
             RadioButton24.Checked = False
         End If
-        If Row = 24 Then
+        If CycleDay = 24 Then
             RadioButton25.Checked = True
         Else
             RadioButton25.Checked = False
         End If
-        If Row = 25 Then
+        If CycleDay = 25 Then
             RadioButton26.Checked = True
         Else
             RadioButton26.Checked = False
         End If
-        If Row = 26 Then
+        If CycleDay = 26 Then
             RadioButton27.Checked = True
         Else
             RadioButton27.Checked = False
         End If
-        If Row = 27 Then
+        If CycleDay = 27 Then
             RadioButton28.Checked = True
         Else
             RadioButton28.Checked = False
         End If
-        If Row = 28 Then
+        If CycleDay = 28 Then
             RadioButton29.Checked = True
         Else
             RadioButton29.Checked = False
         End If
-        If Row = 29 Then
+        If CycleDay = 29 Then
             RadioButton30.Checked = True
         Else
             RadioButton30.Checked = False
         End If
-        If Row = 30 Then
+        If CycleDay = 30 Then
             RadioButton31.Checked = True
         Else
             RadioButton31.Checked = False
         End If
-        If Row = 31 Then
+        If CycleDay = 31 Then
             RadioButton32.Checked = True
         Else
             RadioButton32.Checked = False
         End If
-        If Row = 32 Then
+        If CycleDay = 32 Then
             RadioButton33.Checked = True
         Else
             RadioButton33.Checked = False
         End If
-        If Row = 33 Then
+        If CycleDay = 33 Then
             RadioButton34.Checked = True
         Else
             RadioButton34.Checked = False
         End If
-        If Row = 34 Then
+        If CycleDay = 34 Then
             RadioButton35.Checked = True
         Else
             RadioButton35.Checked = False
         End If
 
-        ' Exactly one marker is made visible for a Row in 0 to 34, and none for any other Row. The
-        ' blink handler toggles all 35 labels, so this visibility alone decides which marker the
-        ' user sees blinking.
-        If Row = 0 Then
+        ' Exactly one marker is made visible for a CycleDay in 0 to 34, and none for any other
+        ' value. The blink handler toggles all 35 labels, so this visibility alone decides which
+        ' marker the user sees blinking.
+        If CycleDay = 0 Then
             Label67.Visible = True
         Else
             Label67.Visible = False
         End If
-        If Row = 1 Then
+        If CycleDay = 1 Then
             Label68.Visible = True
         Else
             Label68.Visible = False
         End If
-        If Row = 2 Then
+        If CycleDay = 2 Then
             Label69.Visible = True
         Else
             Label69.Visible = False
         End If
-        If Row = 3 Then
+        If CycleDay = 3 Then
             Label70.Visible = True
         Else
             Label70.Visible = False
         End If
-        If Row = 4 Then
+        If CycleDay = 4 Then
             Label71.Visible = True
         Else
             Label71.Visible = False
         End If
-        If Row = 5 Then
+        If CycleDay = 5 Then
             Label72.Visible = True
         Else
             Label72.Visible = False
         End If
-        If Row = 6 Then
+        If CycleDay = 6 Then
             Label73.Visible = True
         Else
             Label73.Visible = False
         End If
-        If Row = 7 Then
+        If CycleDay = 7 Then
             Label74.Visible = True
         Else
             Label74.Visible = False
         End If
-        If Row = 8 Then
+        If CycleDay = 8 Then
             Label75.Visible = True
         Else
             Label75.Visible = False
         End If
-        If Row = 9 Then
+        If CycleDay = 9 Then
             Label76.Visible = True
         Else
             Label76.Visible = False
         End If
-        If Row = 10 Then
+        If CycleDay = 10 Then
             Label77.Visible = True
         Else
             Label77.Visible = False
         End If
-        If Row = 11 Then
+        If CycleDay = 11 Then
             Label78.Visible = True
         Else
             Label78.Visible = False
         End If
-        If Row = 12 Then
+        If CycleDay = 12 Then
             Label79.Visible = True
         Else
             Label79.Visible = False
         End If
-        If Row = 13 Then
+        If CycleDay = 13 Then
             Label80.Visible = True
         Else
             Label80.Visible = False
         End If
-        If Row = 14 Then
+        If CycleDay = 14 Then
             Label81.Visible = True
         Else
             Label81.Visible = False
         End If
-        If Row = 15 Then
+        If CycleDay = 15 Then
             Label82.Visible = True
         Else
             Label82.Visible = False
         End If
-        If Row = 16 Then
+        If CycleDay = 16 Then
             Label83.Visible = True
         Else
             Label83.Visible = False
         End If
-        If Row = 17 Then
+        If CycleDay = 17 Then
             Label84.Visible = True
         Else
             Label84.Visible = False
         End If
-        If Row = 18 Then
+        If CycleDay = 18 Then
             Label85.Visible = True
         Else
             Label85.Visible = False
         End If
-        If Row = 19 Then
+        If CycleDay = 19 Then
             Label86.Visible = True
         Else
             Label86.Visible = False
         End If
-        If Row = 20 Then
+        If CycleDay = 20 Then
             Label87.Visible = True
         Else
             Label87.Visible = False
         End If
-        If Row = 21 Then
+        If CycleDay = 21 Then
             Label88.Visible = True
         Else
             Label88.Visible = False
         End If
-        If Row = 22 Then
+        If CycleDay = 22 Then
             Label89.Visible = True
         Else
             Label89.Visible = False
         End If
-        If Row = 23 Then
+        If CycleDay = 23 Then
             Label90.Visible = True
         Else
             Label90.Visible = False
         End If
-        If Row = 24 Then
+        If CycleDay = 24 Then
             Label91.Visible = True
         Else
             Label91.Visible = False
         End If
-        If Row = 25 Then
+        If CycleDay = 25 Then
             Label92.Visible = True
         Else
             Label92.Visible = False
         End If
-        If Row = 26 Then
+        If CycleDay = 26 Then
             Label93.Visible = True
         Else
             Label93.Visible = False
         End If
-        If Row = 27 Then
+        If CycleDay = 27 Then
             Label94.Visible = True
         Else
             Label94.Visible = False
         End If
-        If Row = 28 Then
+        If CycleDay = 28 Then
             Label95.Visible = True
         Else
             Label95.Visible = False
         End If
-        If Row = 29 Then
+        If CycleDay = 29 Then
             Label96.Visible = True
         Else
             Label96.Visible = False
         End If
-        If Row = 30 Then
+        If CycleDay = 30 Then
             Label97.Visible = True
         Else
             Label97.Visible = False
         End If
-        If Row = 31 Then
+        If CycleDay = 31 Then
             Label98.Visible = True
         Else
             Label98.Visible = False
         End If
-        If Row = 32 Then
+        If CycleDay = 32 Then
             Label99.Visible = True
         Else
             Label99.Visible = False
         End If
-        If Row = 33 Then
+        If CycleDay = 33 Then
             Label100.Visible = True
         Else
             Label100.Visible = False
         End If
-        If Row = 34 Then
+        If CycleDay = 34 Then
             Label101.Visible = True
         Else
             Label101.Visible = False
